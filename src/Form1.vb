@@ -68,7 +68,7 @@ Public Class Form1
         Try
 
             sfd.Title = "Save Image"
-            sfd.Filter = "Joint Photographic Experts Group Image (*.jpeg . *.jpg)|*.jpeg,*.jpg"
+            sfd.Filter = "Joint Photographic Experts Group Image (*.jpeg . *.jpg)|*.jpeg;*.jpg"
             If sfd.ShowDialog = Windows.Forms.DialogResult.OK Then
                 If sfd.FilterIndex = 1 Then
                     PictureBox1.Image.Save(sfd.FileName, ImageFormat.Jpeg)
