@@ -184,9 +184,9 @@ Public Class Form1
             ' The combined entry comes first, so it is the default selection.
             ofd.Filter = "All Supported Formats(*.mkws,*.bmp,*.jpg.*.jpeg,*.painetta,*.gif,*.emf,*.emf,*.tiff,*.png)|*.mkws;*.bmp;*.jpg;*.jpeg;*.painetta;*.gif;*.emf;*.emf;*.tiff;*.png|Imakwees Image (*.mkws)|*.mkws|Bitmap Image (*.bmp)|*.bmp|Joint Photographic Experts Group Image (*.jpeg,*.jpg)|*.jpeg;*.jpg|Painetta Image (*.painetta)|*.painetta|Graphics Interchange Format Image (*.gif)|*.gif|Enhanced Metafile Image (*.emf)|*.emf|Windows Metafile Image (*.wmf)|*.wmf|Tagged Image File Format Image (*.tiff)|*.tiff|Portable Network Graphics (*.png)|*.png"
             If ofd.ShowDialog = Windows.Forms.DialogResult.OK Then
-                ' Only the path is set here, and the PictureBox does the loading. A file that
-                ' fails to decode shows ErrorImage, which is the same resource as the blank
-                ' picture.
+                ' Only the path is set here, and the PictureBox loads it at once (WaitOnLoad),
+                ' so the label below reads the new size. A file that fails to decode throws,
+                ' the Catch swallows it, and the previous picture stays.
                 PictureBox1.ImageLocation = ofd.FileName
             End If
         Catch ex As Exception
