@@ -18,7 +18,7 @@ Public Class ConvertToMKWS
     End Sub
 
     ''' <summary>
-    ''' With no picture loaded, Image is Nothing: the call throws, the Catch swallows it, and
+    ''' With no picture loaded, Image is Nothing: the call throws, the Catch shows the error, and
     ''' nothing is written.
     ''' </summary>
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
@@ -30,6 +30,7 @@ Public Class ConvertToMKWS
                 PictureBox1.Image.Save(SFD.FileName, Imaging.ImageFormat.Jpeg) 'Save As Given FileName To MKWS (Imakwees) Image Type
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Save Image", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

@@ -65,11 +65,12 @@ Public Class Convertor
                 ' a save if more entries are added ahead of this one.
                 If SFD.FilterIndex = 1 Then
                     ' If no picture has been loaded, Image is Nothing. The call then throws, the
-                    ' Catch swallows it, and nothing is written.
+                    ' Catch shows the error, and nothing is written.
                     PictureBox1.Image.Save(SFD.FileName, Imaging.ImageFormat.Bmp) 'Save As Given FileName To BMP (Bitmap) Image Type
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Save Image", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -86,6 +87,7 @@ Public Class Convertor
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Save Image", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -102,6 +104,7 @@ Public Class Convertor
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Save Image", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -116,6 +119,7 @@ Public Class Convertor
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Save Image", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -130,6 +134,7 @@ Public Class Convertor
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Save Image", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -144,6 +149,7 @@ Public Class Convertor
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Save Image", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -155,11 +161,12 @@ Public Class Convertor
             If SFD.ShowDialog = Windows.Forms.DialogResult.OK Then
                 If SFD.FilterIndex = 1 Then
                     ' The file name and filter ask for .ico, but the bytes written depend only on
-                    ' ImageFormat.Icon. Any exception from the save is swallowed like the others.
+                    ' ImageFormat.Icon. Any exception from the save is shown like the others.
                     PictureBox1.Image.Save(SFD.FileName, Imaging.ImageFormat.Icon)
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Save Image", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -174,6 +181,7 @@ Public Class Convertor
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Save Image", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -188,6 +196,7 @@ Public Class Convertor
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Save Image", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

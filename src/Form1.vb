@@ -20,8 +20,8 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Like every save handler below, this swallows any exception from the dialog or from
-    ''' Image.Save, so a failed write gives the user no message.
+    ''' Like every save handler below, this shows any exception from the dialog or from
+    ''' Image.Save in a message box, so a failed write is not taken for a saved file.
     ''' </summary>
     Private Sub SaveAsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveAsToolStripMenuItem.Click
         Dim sfd As New SaveFileDialog
@@ -39,7 +39,7 @@ Public Class Form1
                 End If
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Save Image", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -59,7 +59,7 @@ Public Class Form1
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Save Image", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -75,7 +75,7 @@ Public Class Form1
                 End If
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Save Image", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -93,7 +93,7 @@ Public Class Form1
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Save Image", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -108,7 +108,7 @@ Public Class Form1
                 End If
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Save Image", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -124,7 +124,7 @@ Public Class Form1
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Save Image", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -140,7 +140,7 @@ Public Class Form1
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Save Image", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -156,7 +156,7 @@ Public Class Form1
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Save Image", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -171,7 +171,7 @@ Public Class Form1
                 End If
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Save Image", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -247,7 +247,7 @@ Public Class Form1
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Save Image", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

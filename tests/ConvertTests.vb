@@ -25,11 +25,13 @@ Public Class ConvertTests
     End Sub
 
     <Fact>
-    Public Sub Convertor_SaveWithNoPictureWritesNothing()
+    Public Sub Convertor_SaveWithNoPictureShowsTheErrorAndWritesNothing()
         Dim win = ShowFromForm1(Of AlviTec.Convertor)(Function(m) m.ChooseFromAndToToolStripMenuItem)
         Dim file = TempFile(".png")
+        Dim shown = AnswerMessage()
         AnswerDialog(file)
         win.PNGToolStripMenuItem.PerformClick()
+        Assert.True(shown())
         Assert.False(IO.File.Exists(file))
     End Sub
 

@@ -23,6 +23,22 @@ Public MustInherit Class UiTest
         t.Start()
     End Sub
 
+    ''' <summary>Closes the next message box that opens, and returns whether one has opened so far.</summary>
+    Protected Shared Function AnswerMessage() As Func(Of Boolean)
+        Dim shown = False
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick,
+            Sub()
+                Dim box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
+                If box Is Nothing Then Return
+                t.Stop()
+                shown = True
+                box.Close()
+            End Sub
+        t.Start()
+        Return Function() shown
+    End Function
+
     ''' <summary>Lets the message loop run until done is true, for five seconds at most.</summary>
     Protected Shared Function Pump(done As Func(Of Boolean)) As Boolean
         Dim sw = Stopwatch.StartNew()

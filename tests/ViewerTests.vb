@@ -48,13 +48,17 @@ Public Class ViewerTests
     End Sub
 
     <Fact>
-    Public Sub SaveAs_WritesMkwsWithTheJpegEncoder()
+    Public Sub SaveAs_WritesMkwsWithTheJpegEncoderAndShowsAFailure()
         Dim main = OpenPicture(30, 20)
         Dim file = TempFile(".mkws")
         AnswerDialog(file)
         main.SaveAsToolStripMenuItem.PerformClick()
-
         Assert.Equal(Tuple.Create(ImageFormat.Jpeg.Guid, New Size(30, 20)), Decode(file))
+
+        Dim shown = AnswerMessage()
+        AnswerDialog(Path.Combine(TempFile(""), "missing.mkws"))
+        main.SaveAsToolStripMenuItem.PerformClick()
+        Assert.True(shown())
     End Sub
 
     ''' <summary>
