@@ -186,17 +186,13 @@ Public Class Form1
             If ofd.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' Only the path is set here, and the PictureBox loads it at once (WaitOnLoad),
                 ' so the label below reads the new size. A file that fails to decode throws,
-                ' the Catch swallows it, and the previous picture stays.
+                ' the Catch swallows it, and the previous picture and label stay.
                 PictureBox1.ImageLocation = ofd.FileName
+                ImageLabel.Text = "Image : " & ofd.SafeFileName & " | Image Location : " & ofd.FileName & " | Image Width : " & PictureBox1.Image.Size.Width.ToString & " Pixels | Image Height : " & PictureBox1.Image.Size.Height.ToString & " Pixels"
             End If
         Catch ex As Exception
 
         End Try
-
-
-        ' This sits outside the Try, so an exception raised here is not swallowed. It runs even
-        ' when the dialog was cancelled, in which case FileName is empty.
-        ImageLabel.Text = "Image : " & ofd.SafeFileName & " | Image Location : " & ofd.FileName & " | Image Width : " & PictureBox1.Image.Size.Width.ToString & " Pixels | Image Height : " & PictureBox1.Image.Size.Height.ToString & " Pixels"
     End Sub
 
 
@@ -221,12 +217,11 @@ Public Class Form1
             ofd.Filter = "All Supported Formats(*.mkws,*.bmp,*.jpg.*.jpeg,*.painetta,*.gif,*.emf,*.emf,*.tiff,*.png)|*.mkws;*.bmp;*.jpg;*.jpeg;*.painetta;*.gif;*.emf;*.emf;*.tiff;*.png|Imakwees Image (*.mkws)|*.mkws|Bitmap Image (*.bmp)|*.bmp|Joint Photographic Experts Group Image (*.jpeg,*.jpg)|*.jpeg;*.jpg|Painetta Image (*.painetta)|*.painetta|Graphics Interchange Format Image (*.gif)|*.gif|Enhanced Metafile Image (*.emf)|*.emf|Windows Metafile Image (*.wmf)|*.wmf|Tagged Image File Format Image (*.tiff)|*.tiff|Portable Network Graphics (*.png)|*.png"
             If ofd.ShowDialog = Windows.Forms.DialogResult.OK Then
                 PictureBox1.ImageLocation = ofd.FileName
+                ImageLabel.Text = "Image : " & ofd.SafeFileName & " | Image Location : " & ofd.FileName & " | Image Width : " & PictureBox1.Image.Size.Width.ToString & " Pixels | Image Height : " & PictureBox1.Image.Size.Height.ToString & " Pixels"
             End If
         Catch ex As Exception
 
         End Try
-
-        ImageLabel.Text = "Image : " & ofd.SafeFileName & " | Image Location : " & ofd.FileName & " | Image Width : " & PictureBox1.Image.Size.Width.ToString & " Pixels | Image Height : " & PictureBox1.Image.Size.Height.ToString & " Pixels"
     End Sub
 
     Private Sub AnythingToMKWSToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AnythingToMKWSToolStripMenuItem.Click
