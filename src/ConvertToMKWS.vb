@@ -8,7 +8,7 @@ Public Class ConvertToMKWS
         Dim OFD As New OpenFileDialog
         Try
             OFD.Title = "Open Image"
-            OFD.Filter = "All Supported Formats(*.mkws,*.bmp,*.jpg.*.jpeg,*.painetta,*.gif,*.emf,*.emf,*.tiff,*.png)|*.mkws;*.bmp;*.jpg;*.jpeg;*.painetta;*.gif;*.emf;*.wmf;*.tiff;*.png|Imakwees Image (*.mkws)|*.mkws|Bitmap Image (*.bmp)|*.bmp|Joint Photographic Experts Group Image (*.jpeg,*.jpg)|*.jpeg;*.jpg|Painetta Image (*.painetta)|*.painetta|Graphics Interchange Format Image (*.gif)|*.gif|Enhanced Metafile Image (*.emf)|*.emf|Windows Metafile Image (*.wmf)|*.wmf|Tagged Image File Format Image (*.tiff)|*.tiff|Portable Network Graphics (*.png)|*.png"
+            OFD.Filter = "All Supported Formats(*.mkws,*.bmp,*.jpg.*.jpeg,*.painetta,*.gif,*.emf,*.wmf,*.tiff,*.png)|*.mkws;*.bmp;*.jpg;*.jpeg;*.painetta;*.gif;*.emf;*.wmf;*.tiff;*.png|Imakwees Image (*.mkws)|*.mkws|Bitmap Image (*.bmp)|*.bmp|Joint Photographic Experts Group Image (*.jpeg,*.jpg)|*.jpeg;*.jpg|Painetta Image (*.painetta)|*.painetta|Graphics Interchange Format Image (*.gif)|*.gif|Enhanced Metafile Image (*.emf)|*.emf|Windows Metafile Image (*.wmf)|*.wmf|Tagged Image File Format Image (*.tiff)|*.tiff|Portable Network Graphics (*.png)|*.png"
             If OFD.ShowDialog = Windows.Forms.DialogResult.OK Then
                 PictureBox1.ImageLocation = OFD.FileName
             End If

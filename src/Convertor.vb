@@ -14,7 +14,7 @@ Public Class Convertor
         Dim OFD As New OpenFileDialog
         Try
             OFD.Title = "Open Image"
-            OFD.Filter = "All Supported Formats(*.mkws,*.bmp,*.jpg.*.jpeg,*.painetta,*.gif,*.emf,*.emf,*.tiff,*.png)|*.mkws;*.bmp;*.jpg;*.jpeg;*.painetta;*.gif;*.emf;*.wmf;*.tiff;*.png|Imakwees Image (*.mkws)|*.mkws|Bitmap Image (*.bmp)|*.bmp|Joint Photographic Experts Group Image (*.jpeg,*.jpg)|*.jpeg;*.jpg|Painetta Image (*.painetta)|*.painetta|Graphics Interchange Format Image (*.gif)|*.gif|Enhanced Metafile Image (*.emf)|*.emf|Windows Metafile Image (*.wmf)|*.wmf|Tagged Image File Format Image (*.tiff)|*.tiff|Portable Network Graphics (*.png)|*.png"
+            OFD.Filter = "All Supported Formats(*.mkws,*.bmp,*.jpg.*.jpeg,*.painetta,*.gif,*.emf,*.wmf,*.tiff,*.png)|*.mkws;*.bmp;*.jpg;*.jpeg;*.painetta;*.gif;*.emf;*.wmf;*.tiff;*.png|Imakwees Image (*.mkws)|*.mkws|Bitmap Image (*.bmp)|*.bmp|Joint Photographic Experts Group Image (*.jpeg,*.jpg)|*.jpeg;*.jpg|Painetta Image (*.painetta)|*.painetta|Graphics Interchange Format Image (*.gif)|*.gif|Enhanced Metafile Image (*.emf)|*.emf|Windows Metafile Image (*.wmf)|*.wmf|Tagged Image File Format Image (*.tiff)|*.tiff|Portable Network Graphics (*.png)|*.png"
             If OFD.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' Setting ImageLocation lets PictureBox1 load the file itself. The loaded picture
                 ' becomes PictureBox1.Image, which every save handler reads.
