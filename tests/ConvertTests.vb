@@ -1,6 +1,6 @@
 Imports System.Drawing.Imaging
 
-''' <summary>Jobs 7 and 8: the Convertor and Image To MKWS windows, opened from Form1's Convert menu.</summary>
+''' <summary>The Convertor and Image To MKWS windows, opened from Form1's Convert menu.</summary>
 Public Class ConvertTests
     Inherits UiTest
 

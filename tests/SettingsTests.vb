@@ -1,4 +1,4 @@
-''' <summary>Job 9: Tools > Settings writes My.Settings, and the windows' timers apply it.</summary>
+''' <summary>Tools > Settings writes My.Settings, and the windows' timers apply it.</summary>
 Public Class SettingsTests
     Inherits UiTest
 

@@ -2,7 +2,7 @@ Imports System.Drawing.Imaging
 Imports System.Reflection
 Imports Microsoft.VisualBasic.ApplicationServices
 
-''' <summary>Jobs 1 to 6: the main window Form1, driven through its own menu items.</summary>
+''' <summary>The main window Form1, driven through its own menu items.</summary>
 Public Class ViewerTests
     Inherits UiTest
 

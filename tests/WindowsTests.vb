@@ -1,4 +1,4 @@
-''' <summary>Jobs 10 to 13: the About MKWS, Help, About and Updates windows, opened from Form1.</summary>
+''' <summary>The About MKWS, Help, About and Updates windows, opened from Form1.</summary>
 Public Class WindowsTests
     Inherits UiTest
 
