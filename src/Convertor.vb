@@ -1,7 +1,7 @@
 Imports System.Drawing
 
 ''' <summary>
-''' Main window: one Browse button loads a picture, and each "Save As..." entry writes it in one
+''' Converter window: one Browse button loads a picture, and each "Save As..." entry writes it in one
 ''' fixed format.
 ''' </summary>
 Public Class Convertor
